@@ -119,7 +119,7 @@ Public Class FrmClassificazione
     Private Sub ApplicaRiposizionamento()
 
         ' FATTORE DI SCALA RISPETTO AL DPI ORIGINALE (96)
-        Dim scala As Single = Me.DeviceDpi / 96.0F
+        Dim scala As Single = Me.CreateGraphics().DpiX / 96.0F
 
         ' Riposiziono i ripiani in verticale, conservando l'offset iniziale
         PicRipiano1.Top = CInt(PicRipiano1.Top * scala)
