@@ -21,7 +21,6 @@ Public Class AudioManager
     ''' </summary>
     Private hovered As Control
     Private playingControl As Control
-    Private playingClip As IO.Stream
 
     ''' <param name="hoverDelayMs">How long the pointer must rest on a control before its clip
     ''' starts.</param>
@@ -54,7 +53,6 @@ Public Class AudioManager
         If playingControl Is sender AndAlso registrations(playingControl).StopOnLeave Then
             My.Computer.Audio.Stop()
             playingControl = Nothing
-            playingClip = Nothing
         End If
     End Sub
 
@@ -68,7 +66,6 @@ Public Class AudioManager
         My.Computer.Audio.Play(clip, If(reg.LoopClip, AudioPlayMode.BackgroundLoop, AudioPlayMode.Background))
         reg.LastStart = Date.Now
         playingControl = hovered
-        playingClip = clip
     End Sub
 
 End Class

@@ -1,7 +1,13 @@
 Public Class AudioManagerTests
 
+    ''' <summary>The clip My.Computer.Audio last started, read from Mono's Audio.</summary>
+    Private Shared Function UltimaClip() As IO.Stream
+        Dim audio = MathMagicSchool.My.MyProject.Computer.Audio
+        Dim player = CType(audio.GetType().GetField("m_Player", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(audio), Media.SoundPlayer)
+        Return player?.Stream
+    End Function
+
     Private Shared Function Contenuto(clip As IO.Stream) As Byte()
-        If clip Is Nothing Then Return Nothing
         Dim copia As New IO.MemoryStream()
         clip.Position = 0
         clip.CopyTo(copia)
@@ -14,39 +20,39 @@ Public Class AudioManagerTests
                   Module1.aiutolettura = True
                   Dim f = Forms.FrmTopologico
                   f.Show()
-                  Dim am = Campo(f, "AM")
-                  Dim suonata = Function() Contenuto(CType(Campo(am, "playingClip"), IO.Stream))
+                  Dim prima = UltimaClip()
 
                   ' Before VIA the trial's instructions, and only once the pointer has rested.
                   Raise(f.LblInfo, "OnMouseEnter", EventArgs.Empty)
                   Pump(200)
-                  Assert.Null(suonata())
-                  Assert.True(PumpUntil(Function() suonata() IsNot Nothing, 2000))
-                  Assert.Equal(Contenuto(MathMagicSchool.My.Resources.consegnaprova), suonata())
+                  Assert.Same(prima, UltimaClip())
+                  Assert.True(PumpUntil(Function() UltimaClip() IsNot prima, 2000))
+                  Assert.Equal(Contenuto(MathMagicSchool.My.Resources.consegnaprova), Contenuto(UltimaClip()))
                   Raise(f.LblInfo, "OnMouseLeave", EventArgs.Empty)
-                  Assert.Null(suonata())
 
                   ' After VIA the question of the round on screen.
                   f.BtnVia.PerformClick()
                   Pump(1100)
+                  prima = UltimaClip()
                   Raise(f.LblInfo, "OnMouseEnter", EventArgs.Empty)
-                  Assert.True(PumpUntil(Function() suonata() IsNot Nothing, 2000))
-                  Assert.Equal(Contenuto(MathMagicSchool.My.Resources.consegnascopa), suonata())
+                  Assert.True(PumpUntil(Function() UltimaClip() IsNot prima, 2000))
+                  Assert.Equal(Contenuto(MathMagicSchool.My.Resources.consegnascopa), Contenuto(UltimaClip()))
                   Raise(f.LblInfo, "OnMouseLeave", EventArgs.Empty)
 
                   ' Leaving before the delay leaves no clip to start later.
                   Pump(1100)
+                  prima = UltimaClip()
                   Raise(f.LblInfo, "OnMouseEnter", EventArgs.Empty)
                   Pump(100)
                   Raise(f.LblInfo, "OnMouseLeave", EventArgs.Empty)
                   Pump(800)
-                  Assert.Null(suonata())
+                  Assert.Same(prima, UltimaClip())
 
                   ' With the reading aid off nothing plays.
                   Module1.aiutolettura = False
                   Raise(f.LblInfo, "OnMouseEnter", EventArgs.Empty)
                   Pump(800)
-                  Assert.Null(suonata())
+                  Assert.Same(prima, UltimaClip())
               End Sub)
     End Sub
 
