@@ -18,7 +18,7 @@ Public Class AxWindowsMediaPlayer
 
     Public Event PlayStateChange As _WMPOCXEvents_PlayStateChangeEventHandler
 
-    Private WithEvents fineMedia As New Timer With {.Interval = 200}
+    Private WithEvents mediaEndTimer As New Timer With {.Interval = 200}
 
     Public Property OcxState As AxHost.State
     Public Property uiMode As String = "full"
@@ -38,16 +38,16 @@ Public Class AxWindowsMediaPlayer
     End Sub
 
     Public Sub close()
-        fineMedia.Stop()
+        mediaEndTimer.Stop()
     End Sub
 
-    Private Sub Cambia(stato As Integer)
-        RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent(stato))
+    Private Sub ChangeState(state As Integer)
+        RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent(state))
     End Sub
 
-    Private Sub fineMedia_Tick(sender As Object, e As EventArgs) Handles fineMedia.Tick
-        fineMedia.Stop()
-        Cambia(8)
+    Private Sub MediaEndTimer_Tick(sender As Object, e As EventArgs) Handles mediaEndTimer.Tick
+        mediaEndTimer.Stop()
+        ChangeState(8)
     End Sub
 
     Public Class PlayerSettings
@@ -63,12 +63,12 @@ Public Class AxWindowsMediaPlayer
         End Sub
 
         Public Sub play()
-            player.Cambia(3)
-            player.fineMedia.Start()
+            player.ChangeState(3)
+            player.mediaEndTimer.Start()
         End Sub
 
         Public Sub [stop]()
-            player.fineMedia.Stop()
+            player.mediaEndTimer.Stop()
         End Sub
     End Class
 End Class
