@@ -254,6 +254,7 @@ Public Class FrmConfronto
                     numeroanimali1 = sorteggio.Next(1, 7)
                     numeroanimali2 = sorteggio.Next(1, 5)
                 Loop While Not ((numeroanimali1 - numeroanimali2 > 1) Or (numeroanimali2 - numeroanimali1 > 1))
+                Clonazione1(PicAnimale1, PanelRecinto1, numeroanimali1)
                 Select Case sottotipo
                     Case 1
 
@@ -265,7 +266,6 @@ Public Class FrmConfronto
                         LblInfo.Text = "CLICCA SULLA PORTA DEL RECINTO CON MENO ANIMALI"
                         If numeroanimali1 > numeroanimali2 Then recintogiusto = 2 Else recintogiusto = 1
                 End Select
-                Clonazione1(PicAnimale1, PanelRecinto1, numeroanimali1)
             Case 2
                 Contenitore.BackgroundImage = My.Resources.sfondo_prato
                 BtnScelta1.Visible = False

@@ -53,4 +53,22 @@ Public Class ConfrontoTests
               End Sub)
     End Sub
 
+    <Fact>
+    Sub PenWithNoRoomForItsAnimalsIsJudgedByWhatItShows()
+        RunUi(Sub()
+                  Dim f = Forms.FrmConfronto
+                  f.Show()
+                  f.BtnVia.PerformClick()
+                  For giro = 1 To 8
+                      ' Room for one animal only: the copies that do not fit are dropped.
+                      f.PanelRecinto1.Size = f.PicAnimale1.Size + New Size(1, 1)
+                      f.NuovoOggetto()
+                      Assert.Equal(1, f.PanelRecinto1.Controls.Count)
+                      Assert.True(f.PanelRecinto2.Controls.Count > 1)
+                      Dim piu = f.LblInfo.Text.Contains("PIÙ")
+                      Assert.Equal(If(piu, 2, 1), CInt(Campo(f, "recintogiusto")))
+                  Next
+              End Sub)
+    End Sub
+
 End Class
