@@ -9,13 +9,13 @@ Public Class MenuTests
                   For Each schermo In schermi
                       schermo.Show()
                       Dim voce = CType(schermo.GetType().GetProperty("DisattivaSuoniToolStripMenuItem", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(schermo), ToolStripMenuItem)
-                      Assert.Equal("ATTIVA SUONI", voce.Text)
-                      voce.PerformClick()
-                      Assert.True(Module1.suoni)
                       Assert.Equal("DISATTIVA SUONI", voce.Text)
                       voce.PerformClick()
                       Assert.False(Module1.suoni)
                       Assert.Equal("ATTIVA SUONI", voce.Text)
+                      voce.PerformClick()
+                      Assert.True(Module1.suoni)
+                      Assert.Equal("DISATTIVA SUONI", voce.Text)
                       schermo.Hide()
                   Next
               End Sub)

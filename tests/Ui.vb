@@ -46,7 +46,7 @@ Friend Module Ui
             lavori.Add(Sub()
                            Module1.provesuperate = 0
                            Module1.aiutolettura = False
-                           Module1.suoni = False
+                           Module1.suoni = True
                            Module1.provasuperataclassificazione = False
                            Module1.provasuperataquantificatori = False
                            Module1.provasuperatacorrispondenza = False
