@@ -9,6 +9,15 @@ Public Class QuantificatoriTests
                   Dim bottoni = {f.BtnScelta1, f.BtnScelta2, f.BtnScelta3}
                   Dim cappelli = CType(Campo(f, "cappelli"), PictureBox()).Take(8)
                   Dim colori = CType(Campo(f, "cappellocolorato"), Image())
+                  ' The hats are drawn, not only placed: Mono draws nothing of an RGB picture shown at its own size.
+                  Dim cappello = cappelli.First(Function(c) c.Visible)
+                  Dim tinta = CType(cappello.BackgroundImage, Bitmap).GetPixel(52, 62)
+                  Using schermo As New Bitmap(1, 1), g = Graphics.FromImage(schermo)
+                      Assert.True(PumpUntil(Function()
+                                                g.CopyFromScreen(cappello.PointToScreen(New Point(52, 62)), Point.Empty, New Size(1, 1))
+                                                Return schermo.GetPixel(0, 0) = tinta
+                                            End Function, 5000))
+                  End Using
                   For punti = 0 To 9
                       Dim sottotipo = CInt(Campo(f, "sottotipo"))
                       If punti = 0 Then
