@@ -637,6 +637,7 @@ Public Class FrmClassificazione
                 RitagliaBackgroundImage(PicOggetto, 128)
                 imggrandezzavista(indiceimage) = True
         End Select
+        PicOggetto.Enabled = True
 
 
         ' Resettaggio variabili
@@ -670,6 +671,8 @@ Public Class FrmClassificazione
 
     Private Async Sub RispostaEsatta()
 
+        ' The object takes no further drop until NuovoOggetto has drawn the next one.
+        PicOggetto.Enabled = False
         ' The score is raised before the await. NuovoOggetto therefore sees the new value, and the
         ' phase boundary checks at 9 and 18 fire on the answer that completes a phase.
         punti = punti + 1                 ' incremento di un punto

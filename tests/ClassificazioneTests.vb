@@ -3,7 +3,7 @@ Public Class ClassificazioneTests
     ''' <summary>Drops the object where the pointer stands over the middle of the shelf.</summary>
     Private Shared Sub Lascia(f As FrmClassificazione, ripiano As Control)
         Dim centro = ripiano.PointToScreen(New Point(ripiano.Width \ 2, ripiano.Height \ 2))
-        f.PicOggetto.Location = f.PicOggetto.Parent.PointToClient(centro)
+        f.PicOggetto.Location = f.PicOggetto.Parent.PointToClient(centro) - New Size(f.PicOggetto.Width \ 2, f.PicOggetto.Height \ 2)
         Cursor.Position = centro
         Raise(f.PicOggetto, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
@@ -43,6 +43,11 @@ Public Class ClassificazioneTests
                           Assert.Equal(casa, f.PicOggetto.Location)
                       End If
                       Lascia(f, ripiani(giusto))
+                      If punti = 1 Then
+                          ' Dropped again while it shakes: the answer counts once.
+                          Clicca(Cursor.Position)
+                          Pump(600)
+                      End If
                       Assert.Equal(punti + 1, CInt(Campo(f, "punti")))
                       If punti < 23 Then Assert.True(PumpUntil(Function() f.PicOggetto.BackgroundImage Is Nothing))
                   Next

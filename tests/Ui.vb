@@ -86,6 +86,20 @@ Friend Module Ui
         GetType(Control).GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctrl, {e})
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (nome As IntPtr) As IntPtr
+    Private Declare Function XFlush Lib "libX11.so.6" (schermo As IntPtr) As Integer
+    Private Declare Function XTestFakeMotionEvent Lib "libXtst.so.6" (schermo As IntPtr, numero As Integer, x As Integer, y As Integer, ritardo As ULong) As Integer
+    Private Declare Function XTestFakeButtonEvent Lib "libXtst.so.6" (schermo As IntPtr, pulsante As UInteger, premuto As Integer, ritardo As ULong) As Integer
+    Private ReadOnly schermoX As IntPtr = XOpenDisplay(IntPtr.Zero)
+
+    ''' <summary>Clicks a point of the screen through the X server, as a mouse does: a disabled control gets no click.</summary>
+    Sub Clicca(punto As Point)
+        XTestFakeMotionEvent(schermoX, -1, punto.X, punto.Y, 0)
+        XTestFakeButtonEvent(schermoX, 1, 1, 0)
+        XTestFakeButtonEvent(schermoX, 1, 0, 0)
+        XFlush(schermoX)
+    End Sub
+
     Function Campo(obj As Object, nome As String) As Object
         Return obj.GetType().GetField(nome, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(obj)
     End Function
