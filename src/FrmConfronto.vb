@@ -214,6 +214,8 @@ Public Class FrmConfronto
 
                 Contenitore.Visible = True
                 Contenitore.BackgroundImage = My.Resources.magic_farm
+                BtnScelta1.Enabled = True
+                BtnScelta2.Enabled = True
                 BtnAnimale.Visible = False
                 BtnOk.Visible = False
                 PanelMaghetti.Visible = False
@@ -445,10 +447,14 @@ Public Class FrmConfronto
 
     '------------------------------------------------------------------------------------------------------------
     Private Sub Btnscelta1_Click_1(sender As Object, e As EventArgs) Handles BtnScelta1.Click
+        BtnScelta1.Enabled = False
+        BtnScelta2.Enabled = False
         If recintogiusto = 1 Then RispostaEsatta() Else RispostaSbagliata()
     End Sub
 
     Private Sub Btnscelta2_Click_1(sender As Object, e As EventArgs) Handles BtnScelta2.Click
+        BtnScelta1.Enabled = False
+        BtnScelta2.Enabled = False
         If recintogiusto = 2 Then RispostaEsatta() Else RispostaSbagliata()
     End Sub
     '--------------------------------------------------------------------------------------------------------

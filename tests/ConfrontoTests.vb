@@ -20,6 +20,8 @@ Public Class ConfrontoTests
                           Dim giusto = If(primo = piu, f.BtnScelta1, f.BtnScelta2)
                           Dim sbagliato = If(primo = piu, f.BtnScelta2, f.BtnScelta1)
                           If provatoRecinto Then giusto.PerformClick() Else sbagliato.PerformClick()
+                          ' A second click while the result shows counts nothing.
+                          giusto.PerformClick()
                       Else
                           Dim maghetti = Visibili(f.PanelMaghetti)
                           ' Add then remove: back to none, and removing at none does nothing.
