@@ -120,7 +120,7 @@ Public Class FrmTopologico
                             Case 4
                                 Return My.Resources.consegnabambino
                             Case 5
-                                Return My.Resources.consegnacorona
+                                Return My.Resources.consegnacorda
                             Case Else
                                 Return Nothing
                         End Select

@@ -1,13 +1,13 @@
 Public Class AudioManagerTests
 
     ''' <summary>The clip My.Computer.Audio last started, read from Mono's Audio.</summary>
-    Private Shared Function UltimaClip() As IO.Stream
+    Friend Shared Function UltimaClip() As IO.Stream
         Dim audio = MathMagicSchool.My.MyProject.Computer.Audio
         Dim player = CType(audio.GetType().GetField("m_Player", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(audio), Media.SoundPlayer)
         Return player?.Stream
     End Function
 
-    Private Shared Function Contenuto(clip As IO.Stream) As Byte()
+    Friend Shared Function Contenuto(clip As IO.Stream) As Byte()
         Dim copia As New IO.MemoryStream()
         clip.Position = 0
         clip.CopyTo(copia)

@@ -17,6 +17,15 @@ Public Class TopologicoTests
                           ' The object stands in the half that the right answer names.
                           Assert.Equal(giusta = 1, f.PicOggetto.Top < f.Contenitore.Height \ 2)
                       End If
+                      If punti = 8 Then
+                          ' The reading aid reads the question of the round: the rope.
+                          Module1.aiutolettura = True
+                          Dim prima = AudioManagerTests.UltimaClip()
+                          Raise(f.LblInfo, "OnMouseEnter", EventArgs.Empty)
+                          Assert.True(PumpUntil(Function() AudioManagerTests.UltimaClip() IsNot prima, 2000))
+                          Assert.Equal(AudioManagerTests.Contenuto(MathMagicSchool.My.Resources.consegnacorda), AudioManagerTests.Contenuto(AudioManagerTests.UltimaClip()))
+                          Raise(f.LblInfo, "OnMouseLeave", EventArgs.Empty)
+                      End If
                       If punti = 0 Then
                           ' A wrong answer scores nothing and a new round follows.
                           If giusta = 1 Then f.BtnScelta2.PerformClick() Else f.BtnScelta1.PerformClick()
