@@ -118,6 +118,11 @@ Public Class FrmClassificazione
 
     Private Sub ApplicaRiposizionamento()
 
+        ' The form is shown again after the market with its shelves already placed: scale once.
+        Static applicato As Boolean
+        If applicato Then Exit Sub
+        applicato = True
+
         ' FATTORE DI SCALA RISPETTO AL DPI ORIGINALE (96)
         Dim scala As Single = Me.CreateGraphics().DpiX / 96.0F
 

@@ -17,6 +17,11 @@ Public Class ClassificazioneTests
         RunUi(Sub()
                   Dim f = Forms.FrmClassificazione
                   f.Show()
+                  ' Out to the market and back: the shelves keep their place at any DPI.
+                  Dim alto = f.PicRipiano1.Top
+                  f.MagicMarketToolStripMenuItem.PerformClick()
+                  Forms.FrmMarket.BtnBacchetta.PerformClick()
+                  Assert.Equal(alto, f.PicRipiano1.Top)
                   f.BtnVia.PerformClick()
                   Dim casa = f.PicOggetto.Location
                   Dim ripiani As Control() = {f.PanelRipianoAlto, f.PanelRipianoMedio, f.PanelRipianoBasso}
