@@ -420,7 +420,11 @@ Public Class FrmClassificazione
             ' This fallback must produce the same end screen as the PlayStateChange handler. Keep
             ' the two in step.
             TableLayoutPanel1.Visible = True
+            PanelNoFlick1.BackgroundImage = My.Resources.sfumatoazzurro
+            PanelNoFlick1.BackgroundImageLayout = ImageLayout.Tile
+            PicEsito.Visible = False
             PanelNoFlick1.Visible = True
+            LblConsegna.Visible = False
             ' Example: with a 1002×687 client area and the 600×400 label, the label goes to (201,
             ' 144).
             LblProvaSuperata.Left = CInt((Me.ClientSize.Width - LblProvaSuperata.Width) / 2.0)

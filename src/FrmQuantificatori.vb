@@ -428,6 +428,9 @@ Public Class FrmQuantificatori
     ''' </summary>
     Private Sub Clonazione(pbOriginale As PictureBox, pannelloDestinazione As Panel, n As Integer) 'n è il numero degli eventuali cloni
         Dim rects As New List(Of Rectangle)
+        For Each vecchia In pannelloDestinazione.Controls.OfType(Of PictureBox)().Where(Function(p) p IsNot pbOriginale AndAlso p IsNot PicEsito).ToList()
+            vecchia.Dispose()
+        Next
         pannelloDestinazione.Controls.Clear()
         If numeropietre > 0 Then
 

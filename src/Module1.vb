@@ -131,6 +131,7 @@ Module Module1
         scaled.UnlockBits(bmpData)
 
         Dim newRegion As New Region(regionPath)
+        regionPath.Dispose()
         pic.Region = newRegion
 
         pic.Invalidate()
