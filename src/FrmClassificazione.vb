@@ -209,13 +209,13 @@ Public Class FrmClassificazione
         RegistraControlli()
     End Sub
 
-    Private Sub NomeFrmClassificazione_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub FrmClassificazione_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' This stops any clip started through My.Computer.Audio, such as the reading-aid
         ' announcement, when this form gains focus.
         My.Computer.Audio.Stop()
     End Sub
 
-    Private Sub FrmConfronto_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
+    Private Sub FrmClassificazione_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         'media player
         Me.CenterToScreen()
         CentraMediaPlayer()

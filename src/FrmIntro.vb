@@ -157,7 +157,7 @@ Public Class FrmIntro
 
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PicAudio.Click
+    Private Sub PicAudio_Click(sender As Object, e As EventArgs) Handles PicAudio.Click
 
         'suona campanello
         PlaySoundInvito()
