@@ -62,8 +62,8 @@ Public Class FrmTopologico
     Dim picaperta2 As Boolean
     Dim picaperta3 As Boolean
     Dim picaperta4 As Boolean
-    Dim booleantrue As Integer = 0
-    Dim booleantrue2 As Integer = 0
+    Dim estrazioniapertochiuso As Integer = 0
+    Dim estrazionidentrofuori As Integer = 0
 
     ' Variabili per dimensione e stato del form e dell'intestazione
     Private Dimensione_Iniziale As Size
@@ -238,7 +238,7 @@ Public Class FrmTopologico
         BtnVia.Enabled = True
         PicEsito.Visible = False
         PicOggetto.Visible = False
-        booleantrue = 0
+        estrazioniapertochiuso = 0
         If suoni = False Then
             ' The menu text names the action the click will take, not the current state.
             DisattivaSuoniToolStripMenuItem.Text = "ATTIVA SUONI"
@@ -476,11 +476,11 @@ Public Class FrmTopologico
                 BtnScelta2.Text = "FUORI"
                 ' Each half also resets itself when all five of its pictures are seen. This
                 ' counter clears all ten after nine draws of this type.
-                If booleantrue2 > 8 Then
+                If estrazionidentrofuori > 8 Then
                     For x = 0 To 9
                         dentrofuorivista(x) = False
                     Next
-                    booleantrue2 = 0
+                    estrazionidentrofuori = 0
                 End If
                 If dentrofuori = 1 Then
                     ' This reset must come before the Do loop. If all five entries of this half
@@ -495,7 +495,7 @@ Public Class FrmTopologico
                     Loop While dentrofuorivista(indiceimage) = True
                     PicDentrofuori.Image = imgdentrofuori(indiceimage)
                     dentrofuorivista(indiceimage) = True
-                    booleantrue2 = booleantrue2 + 1
+                    estrazionidentrofuori = estrazionidentrofuori + 1
                 Else
                     AzzeraSeTutteViste(dentrofuorivista, 5, 9)
                     Do
@@ -503,7 +503,7 @@ Public Class FrmTopologico
                     Loop While dentrofuorivista(indiceimage) = True
                     PicDentrofuori.Image = imgdentrofuori(indiceimage)
                     dentrofuorivista(indiceimage) = True
-                    booleantrue2 = booleantrue2 + 1
+                    estrazionidentrofuori = estrazionidentrofuori + 1
                 End If
                 PicDentrofuori.Visible = True
 
@@ -549,8 +549,8 @@ Public Class FrmTopologico
             Case 5
                 ' Counts type-5 draws. After eight draws every flag is cleared, whichever halves
                 ' were used.
-                If booleantrue = 8 Then
-                    booleantrue = 0
+                If estrazioniapertochiuso = 8 Then
+                    estrazioniapertochiuso = 0
                     For x = 0 To 7
                         picapechiuvista(x) = False
                     Next
@@ -574,7 +574,7 @@ Public Class FrmTopologico
 
                     picapechiuvista(indiceimage) = True
                     PicEsito.Image = immagini(indiceimage)
-                    booleantrue = booleantrue + 1
+                    estrazioniapertochiuso = estrazioniapertochiuso + 1
 
                 Else
                     AzzeraSeTutteViste(picapechiuvista, 4, 7)
@@ -583,7 +583,7 @@ Public Class FrmTopologico
                     Loop While picapechiuvista(indiceimage) = True
                     picapechiuvista(indiceimage) = True
                     PicEsito.Image = immagini(indiceimage)
-                    booleantrue = booleantrue + 1
+                    estrazioniapertochiuso = estrazioniapertochiuso + 1
 
                 End If
                 PicEsito.Visible = True
