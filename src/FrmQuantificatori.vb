@@ -133,7 +133,7 @@ Public Class FrmQuantificatori
             Dim cp As CreateParams = MyBase.CreateParams
             ' The extra style is OR-ed into the base value, so the styles the base class already
             ' set are kept.
-            cp.ExStyle = cp.ExStyle Or 33554432
+            cp.ExStyle = cp.ExStyle Or &H2000000 ' WS_EX_COMPOSITED
             Return cp
         End Get
     End Property
@@ -443,12 +443,12 @@ Public Class FrmQuantificatori
 
                 Dim posizionato As Boolean = False
                 Dim tentativi As Integer = 0
-                Dim maxmax As Integer = 10000
+                Dim maxTentativi As Integer = 10000
 
                 ' Random positions are tried until a stone overlaps none already placed, up to
                 ' 10000 attempts. A stone that finds no free spot is not added, so fewer than n
                 ' stones can appear.
-                While Not posizionato AndAlso tentativi < maxmax
+                While Not posizionato AndAlso tentativi < maxTentativi
                     tentativi += 1
 
                     ' The upper bound of Next is exclusive, so every stone lies fully inside the
@@ -576,13 +576,11 @@ Public Class FrmQuantificatori
         System.IO.File.WriteAllBytes(tempPath, videoBytes)
 
         Try
-            Dim tempVideoPath As String = tempPath
-
             ' Configura il player con il file temporaneo
             AxWindowsMediaPlayer1.uiMode = "none"
             AxWindowsMediaPlayer1.settings.volume = 80
             AxWindowsMediaPlayer1.settings.mute = False
-            AxWindowsMediaPlayer1.URL = tempVideoPath
+            AxWindowsMediaPlayer1.URL = tempPath
 
             'Avvia il video
             AxWindowsMediaPlayer1.Ctlcontrols.play()
