@@ -656,7 +656,7 @@ Public Class FrmClassificazione
             indicepicripiano3 = 0
         End If
 
-        ' ========== SESTA FASE ==========  Indicazione dell'attributo in base al quale posizionare gli oggetti:
+        ' Indicazione dell'attributo in base al quale posizionare gli oggetti:
         If punti = 9 Then
             'sostituisce le icone
             PicCriterio1.Image = My.Resources.icona_quadrato
@@ -664,7 +664,7 @@ Public Class FrmClassificazione
             PicCriterio3.Image = My.Resources.icona_triangolo
         End If
 
-        ' ========== SETTIMA FASE ==========  Indicazione dell'attributo grandezza per posizionare gli oggetti:
+        ' Indicazione dell'attributo grandezza per posizionare gli oggetti:
 
 
         If punti = 18 Then
@@ -693,8 +693,6 @@ Public Class FrmClassificazione
 
         ' Effetto vibrazione
         Await Module1.Shake(PicOggetto, True)
-
-        '*************** SESTA FASE ***************
 
         Select Case tipo
             Case 1
@@ -742,8 +740,6 @@ Public Class FrmClassificazione
                 End If
         End Select
 
-
-        '*************** SETTIMA FASE ***************
 
         If punti = 9 Or punti = 18 Then
             PicOggetto.Visible = False

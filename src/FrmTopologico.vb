@@ -11,7 +11,7 @@ Imports System.Threading
 Public Class FrmTopologico
 
     ' ===================================================================
-    ' 3. DICHIARAZIONI DI VARIABILI
+    ' DICHIARAZIONI DI VARIABILI
     ' ===================================================================
 
     Private AM As New AudioManager(500, 1000)
@@ -80,7 +80,7 @@ Public Class FrmTopologico
     Dim dentrofuorivista(9) As Boolean
 
     ' ===================================================================
-    ' 4. COSTRUTTORE
+    ' COSTRUTTORE
     ' ===================================================================
 
     Public Sub New()
@@ -91,7 +91,7 @@ Public Class FrmTopologico
     End Sub
 
     ' ===================================================================
-    ' 5. METODI PER LA GESTIONE AUDIO
+    ' METODI PER LA GESTIONE AUDIO
     ' ===================================================================
 
     Public Sub RegistraControlli()
@@ -223,7 +223,7 @@ Public Class FrmTopologico
 
 
     ' ===================================================================
-    ' 6. EVENTI DEL FORM
+    ' EVENTI DEL FORM
     ' ===================================================================
 
     Private Sub FrmTopologico_load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -688,7 +688,7 @@ Public Class FrmTopologico
 
 
     ' ===================================================================
-    ' 7. COMANDI DEL MENU
+    ' COMANDI DEL MENU
     ' ===================================================================
 
 
@@ -774,7 +774,7 @@ Public Class FrmTopologico
     End Sub
 
     ' ===================================================================
-    ' 8. ALTRI BOTTONI
+    ' ALTRI BOTTONI
     ' ===================================================================
 
     Private Sub BtnMarket_Click(sender As Object, e As EventArgs) Handles BtnMarket.Click
