@@ -267,7 +267,7 @@ Public Class FrmTopologico
 
         AxWindowsMediaPlayer1.Visible = False
         LblPunti.Text = $"Punti: {punti}"
-        LblInfo.Text = $"PER CONQUISTARE LA SCOPA MAGICA SERVONO 10 PUNTI." & vbCrLf & $"PREMI SU VIA E SEGUI I COMANDI!"
+        LblInfo.Text = "PER CONQUISTARE LA SCOPA MAGICA SERVONO 10 PUNTI." & vbCrLf & "PREMI SU VIA E SEGUI I COMANDI!"
         BtnVia.Focus()
         ' registra i controlli per la lettura vocale
         RegistraControlli()
